@@ -5,7 +5,7 @@ Public Class Form1
     Dim newy As Integer = 215
     Dim waydow As Boolean = True
     Dim sndfile As String = System.IO.Path.GetDirectoryName( _
-                System.Reflection.Assembly.GetExecutingAssembly.GetName.CodeBase)
+                System.Reflection.Assembly.GetExecutingAssembly.Location)
     Dim player As New System.Media.SoundPlayer(sndfile & "\coin.wav")
     Public rand As String
 
