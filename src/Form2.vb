@@ -26,7 +26,7 @@ Public Class Form2
         End If
     End Sub
 
-    Private Sub PictureBox2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles s1.Click
+    Private Sub s1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles s1.Click
         If s1_ = False Then
             s1.Image = My.Resources.switchon
             s1_ = True
@@ -67,7 +67,7 @@ Public Class Form2
 
     End Sub
 
-    Private Sub s2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles s2.Click
+    Private Sub s2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles s2.Click
         If s2_ = False Then
             s2.Image = My.Resources.switchon
             s2_ = True
