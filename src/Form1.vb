@@ -58,7 +58,7 @@ Public Class Form1
     Private Sub coinbox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles coinbox.Click
         ' A click mid-flip keeps the current height and just picks a new result.
         timer.Enabled = True
-        Player.Play()
+        player.Play()
 
         rand = Int(Rnd() * (1 + 1))
 
