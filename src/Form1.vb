@@ -2,8 +2,8 @@ Imports System.Media
 
 
 Public Class Form1
-    Dim newy As Integer = 215
-    Dim waydow As Boolean = True
+    Dim coinHeight As Integer = 215
+    Dim shrinking As Boolean = True
     Dim sndfile As String = System.IO.Path.GetDirectoryName( _
                 System.Reflection.Assembly.GetExecutingAssembly.Location)
     Dim player As New System.Media.SoundPlayer(sndfile & "\coin.wav")
@@ -72,44 +72,44 @@ Public Class Form1
         If My.Forms.Form2.s2_ = False Then
             GoTo skiptoo
         End If
-        If newy < 8 Then
-            waydow = False
+        If coinHeight < 8 Then
+            shrinking = False
 
         End If
-        If waydow = True Then
+        If shrinking = True Then
 
             ' From 215 in steps of 60 the height runs 215, 155, 95, 35, -25, then back 35, 95,
             ' 155, 215, so Top moves 140 each way and ends where it began.
-            newy = newy - 60
-            coinbox.Size = New Size(215, newy)
+            coinHeight = coinHeight - 60
+            coinbox.Size = New Size(215, coinHeight)
             coinbox.Top = coinbox.Top - 35
         Else
 
 
         End If
 
-        If waydow = False Then
+        If shrinking = False Then
 
-            newy = newy + 60
-            coinbox.Size = New Size(215, newy)
+            coinHeight = coinHeight + 60
+            coinbox.Size = New Size(215, coinHeight)
             coinbox.Top = coinbox.Top + 35
 
-            ' The timer only stops if newy lands exactly on 215 again, so the start value and step
+            ' The timer only stops if coinHeight lands exactly on 215 again, so the start value and step
             ' must stay in step.
-            If newy = 215 Then
+            If coinHeight = 215 Then
                 timer.Enabled = False
                 ' Reset so the next flip starts by shrinking.
-                waydow = True
+                shrinking = True
             Else
             End If
         End If
 
 
-        If newy < 50 Then
+        If coinHeight < 50 Then
             coinbox.Image = My.Resources.coin3
         End If
         ' The result face only appears on the way back up, once the coin is wider than 80.
-        If waydow = False And newy > 80 Then
+        If shrinking = False And coinHeight > 80 Then
             If rand = 0 Then
                 coinbox.Image = My.Resources.coin1
             Else
@@ -122,36 +122,36 @@ Public Class Form1
         GoTo end1
 skiptoo:
 
-        If newy < 8 Then
-            waydow = False
+        If coinHeight < 8 Then
+            shrinking = False
 
         End If
-        If waydow = True Then
-            newy = newy - 60
-            coinbox.Size = New Size(215, newy)
+        If shrinking = True Then
+            coinHeight = coinHeight - 60
+            coinbox.Size = New Size(215, coinHeight)
             coinbox.Top = coinbox.Top - 35
         Else
 
 
         End If
 
-        If waydow = False Then
-            newy = newy + 60
-            coinbox.Size = New Size(215, newy)
+        If shrinking = False Then
+            coinHeight = coinHeight + 60
+            coinbox.Size = New Size(215, coinHeight)
             coinbox.Top = coinbox.Top + 35
 
-            If newy = 215 Then
+            If coinHeight = 215 Then
                 timer.Enabled = False
-                waydow = True
+                shrinking = True
             Else
             End If
         End If
 
 
-        If newy < 50 Then
+        If coinHeight < 50 Then
             coinbox.Image = My.Resources.coin3a
         End If
-        If waydow = False And newy > 80 Then
+        If shrinking = False And coinHeight > 80 Then
             If rand = 0 Then
                 coinbox.Image = My.Resources.coin1a
             Else
