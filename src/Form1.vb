@@ -70,7 +70,7 @@ Public Class Form1
         ' When s2_ is False the flip uses the coin1a/coin2a/coin3a images, otherwise
         ' coin1/coin2/coin3; both branches animate identically.
         If My.Forms.Form2.s2_ = False Then
-            GoTo skiptoo
+            GoTo secondDesign
         End If
         If coinHeight < 8 Then
             shrinking = False
@@ -120,7 +120,7 @@ Public Class Form1
         End If
 
         GoTo end1
-skiptoo:
+secondDesign:
 
         If coinHeight < 8 Then
             shrinking = False
